@@ -11,7 +11,6 @@ var TelerikStandIn = {
         var args = { cancel: false };
         args.get_item = function () { return item; };
         args.set_cancel = function (cancel) { args.cancel = cancel; };
-        args.get_cancel = function () { return args.cancel; };
         return args;
     },
     menuItemClicking: function (link) {

@@ -113,17 +113,11 @@ Namespace Telerik.Web.UI
     Public Class RadComboBoxSelectedIndexChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(text As String, oldText As String, value As String, oldValue As String)
-            Me.Text = text
-            Me.OldText = oldText
+        Public Sub New(value As String)
             Me.Value = value
-            Me.OldValue = oldValue
         End Sub
 
-        Public ReadOnly Property Text As String
-        Public ReadOnly Property OldText As String
         Public ReadOnly Property Value As String
-        Public ReadOnly Property OldValue As String
     End Class
 
     Public Delegate Sub RadComboBoxSelectedIndexChangedEventHandler(sender As Object, e As RadComboBoxSelectedIndexChangedEventArgs)
@@ -132,8 +126,6 @@ Namespace Telerik.Web.UI
     Public Class RadComboBox
         Inherits RadWebControl
         Implements IPostBackDataHandler
-
-        Private OldIndex As Integer
 
         Public ReadOnly Property Items As New RadComboBoxItemCollection()
         Public Property OnClientSelectedIndexChanging As String
@@ -151,13 +143,13 @@ Namespace Telerik.Web.UI
         Public Event SelectedIndexChanged As RadComboBoxSelectedIndexChangedEventHandler
 
         Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            OldIndex = SelectedIndex
+            Dim oldIndex As Integer = SelectedIndex
             SelectedIndex = CInt(postCollection(postDataKey))
-            Return SelectedIndex <> OldIndex
+            Return SelectedIndex <> oldIndex
         End Function
 
         Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
-            RaiseEvent SelectedIndexChanged(Me, New RadComboBoxSelectedIndexChangedEventArgs(Items(SelectedIndex).Text, Items(OldIndex).Text, Items(SelectedIndex).Value, Items(OldIndex).Value))
+            RaiseEvent SelectedIndexChanged(Me, New RadComboBoxSelectedIndexChangedEventArgs(Items(SelectedIndex).Value))
         End Sub
 
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
