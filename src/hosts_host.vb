@@ -87,29 +87,29 @@ Partial Public Class hosts_host
 
     ''' <summary>The documents' row menu, whose items are told apart by their Text.</summary>
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
-        Dim documentID As Object = DirectCast(DirectCast(sender, Control).NamingContainer, GridDataItem).GetDataKeyValue("DocumentID")
+        Dim documentID As Object = RowKey(sender, "DocumentID")
         Select Case e.Item.Text
             Case "Delete"
-                If Execute("DELETE FROM Documents WHERE DocumentID = @p0", documentID) = 0 Then Report("The document no longer exists.")
+                If Execute("DELETE FROM Documents WHERE DocumentID = @p0", documentID) = 0 Then CallClient("alert", "The document no longer exists.")
                 RadGrid1.Rebind()
             Case "Download Document"
                 SendDocument(documentID, "attachment")
             Case "Edit Properties"
-                OpenDialog("EditDocument.aspx?DocumentID=" & CStr(documentID))
+                CallClient("ShowDialog", "EditDocument.aspx?DocumentID=" & CStr(documentID))
             Case "Upload Updated Document"
-                OpenDialog("UploadDocument.aspx?DocumentID=" & CStr(documentID))
+                CallClient("ShowDialog", "UploadDocument.aspx?DocumentID=" & CStr(documentID))
         End Select
     End Sub
 
-    ''' <summary>The links' row menu. Every row's menu is wired here: the row is the sender's naming container.</summary>
+    ''' <summary>The links' row menu.</summary>
     Protected Sub RadMenu2_ItemClick(sender As Object, e As RadMenuEventArgs)
-        Dim linkID As Object = DirectCast(DirectCast(sender, Control).NamingContainer, GridDataItem).GetDataKeyValue("LinkID")
+        Dim linkID As Object = RowKey(sender, "LinkID")
         Select Case e.Item.Text
             Case "Delete"
-                If Execute("DELETE FROM ExternalLinks WHERE LinkID = @p0", linkID) = 0 Then Report("The link no longer exists.")
+                If Execute("DELETE FROM ExternalLinks WHERE LinkID = @p0", linkID) = 0 Then CallClient("alert", "The link no longer exists.")
                 RadGrid2.Rebind()
             Case "Edit Properties"
-                OpenDialog("EditLink.aspx?LinkID=" & CStr(linkID))
+                CallClient("ShowDialog", "EditLink.aspx?LinkID=" & CStr(linkID))
         End Select
     End Sub
 
@@ -126,7 +126,7 @@ Partial Public Class hosts_host
     Private Sub SendDocument(documentID As Object, disposition As String)
         Dim documents As DataTable = Query("SELECT DocumentName, DocumentData FROM Documents WHERE DocumentID = @p0", documentID)
         If documents.Rows.Count = 0 Then
-            Report("The document no longer exists.")
+            CallClient("alert", "The document no longer exists.")
             Return
         End If
         Dim name As String = CStr(documents.Rows(0)("DocumentName"))
@@ -137,13 +137,17 @@ Partial Public Class hosts_host
         Response.End()
     End Sub
 
-    ''' <summary>Opens a dialog of the larger program, a page beside this one.</summary>
-    Private Sub OpenDialog(url As String)
-        ClientScript.RegisterStartupScript(GetType(Page), "dialog", "ShowDialog('" & HttpUtility.JavaScriptStringEncode(url) & "');", True)
-    End Sub
+    ''' <summary>
+    ''' A row menu's row is its naming container; every row's menu is wired to the same handler,
+    ''' so the row is found from the sender.
+    ''' </summary>
+    Private Shared Function RowKey(menu As Object, keyName As String) As Object
+        Return DirectCast(DirectCast(menu, Control).NamingContainer, GridDataItem).GetDataKeyValue(keyName)
+    End Function
 
-    Private Sub Report(message As String)
-        ClientScript.RegisterStartupScript(GetType(Page), "report", "alert('" & HttpUtility.JavaScriptStringEncode(message) & "');", True)
+    ''' <summary>Has the answered page call a client function: alert, or ShowDialog, which opens a dialog of the larger program.</summary>
+    Private Sub CallClient(functionName As String, argument As String)
+        ClientScript.RegisterStartupScript(GetType(Page), functionName, functionName & "('" & HttpUtility.JavaScriptStringEncode(argument) & "');", True)
     End Sub
 
     ''' <summary>
