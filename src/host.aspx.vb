@@ -32,8 +32,10 @@ Partial Public Class hosts_host_aspx
         ' This template only binds inside a RadGrid row. The cast fails if the binding container
         ' is anything other than a GridItem.
         container = CType(target.BindingContainer, GridItem)
-        ' Slot 0 sits inside the href, between MM_openBrWindow(' and ').
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Eval("URL")), CultureInfo.CurrentCulture))
+        ' Slot 0 sits inside the href, between MM_openBrWindow(' and '). The browser HTML-decodes the
+        ' href and then URL-decodes the javascript: link, so the URL is escaped as a script string,
+        ' with % as %25, before it is HTML-encoded.
+        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"), CultureInfo.CurrentCulture)).Replace("%", "%25")), CultureInfo.CurrentCulture))
         ' A DBNull URL gives an empty string from ToString, so it takes the &nbsp; branch and the
         ' cell keeps a visible link. IIf is an ordinary function, so both branches, including
         ' Eval("URL"), are evaluated for every row.

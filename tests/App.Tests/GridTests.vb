@@ -43,10 +43,13 @@ Public Class GridTests
         Site.AddLink(hostID, "https://example.com/wiki", "Wiki")
         Site.AddLink(hostID, "https://example.com/runbook", "Runbook")
         Site.AddLink(hostID, "https://example.com/status", "")
+        Site.AddLink(hostID, "https://example.com/Host's_notes?q=a%26b", "Notes")
         Dim page As New PageVisit(Site, hostID)
 
-        Assert.Equal(3, page.RowIDs("RadGrid2").Length)
+        Assert.Equal(4, page.RowIDs("RadGrid2").Length)
         Assert.Contains("<a href=""javascript: MM_openBrWindow('https://example.com/wiki');"" class=""GridHyperlink""", page.Html)
+        ' The quote stays inside the script string and %26 reaches the window as %26.
+        Assert.Contains("MM_openBrWindow('https://example.com/Host\u0027s_notes?q=a%2526b');", page.Html)
         Assert.Matches(">\s*Runbook</a>", page.Html)
 
         page.PostBack("RadGrid2", "Sort$URL")
