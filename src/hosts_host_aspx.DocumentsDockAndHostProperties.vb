@@ -150,7 +150,7 @@ Partial Public Class hosts_host_aspx
         Me.GridActions = __ctrl
         __ctrl.ID = "GridActions"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display:inline;")
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control116()
 
@@ -198,7 +198,7 @@ Partial Public Class hosts_host_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "Documents_Div"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "word-break: break-all;")
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control67()
 
@@ -263,7 +263,7 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Sub __BuildControl__control65(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control66()
 
@@ -369,7 +369,7 @@ Partial Public Class hosts_host_aspx
         Me.RadDockColumn1 = __ctrl
         __ctrl.ID = "RadDockColumn1"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: top;")
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control40()
 

@@ -14,7 +14,7 @@ Partial Public Class hosts_host_aspx
         __ctrl.ID = "ExternalLinks_Div"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "word-break: break-all;")
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control173()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlImage1())
         __parser.AddParsedSubObject(Me.__BuildControl__control174())
@@ -39,7 +39,7 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Sub __BuildControl__control171(ByVal __ctrl As Global.System.Web.UI.Control)
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control172()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlExternalLinks_Div())
         __parser.AddParsedSubObject(Me.__BuildControl__control223())
@@ -49,16 +49,16 @@ Partial Public Class hosts_host_aspx
     Private Function __BuildControlExternalLinksDock() As Global.Telerik.Web.UI.RadDock
         Dim __ctrl As Global.Telerik.Web.UI.RadDock = New Global.Telerik.Web.UI.RadDock()
         Me.ExternalLinksDock = __ctrl
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ContentTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control171))
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ID = "ExternalLinksDock"
+        __ctrl.ID = "ExternalLinksDock"
         __ctrl.Title = "Recent Hosts"
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
         __ctrl.DockMode = Global.Telerik.Web.UI.DockMode.Docked
         __ctrl.DockHandle = Global.Telerik.Web.UI.DockHandle.None
         __ctrl.DefaultCommands = Global.Telerik.Web.UI.Dock.DefaultCommands.None
         __ctrl.AllowedZones = New String() {"Zone1", "Zone2", "Zone3", "Zone4"}
-        DirectCast(__ctrl, Global.Telerik.Web.UI.RadWebControl).CssClass = "rdDisabled"
+        __ctrl.CssClass = "rdDisabled"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "border: 0px;")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52236, 10612, False})
         Return __ctrl
@@ -74,11 +74,11 @@ Partial Public Class hosts_host_aspx
     Private Function __BuildControlZone4() As Global.Telerik.Web.UI.RadDockZone
         Dim __ctrl As Global.Telerik.Web.UI.RadDockZone = New Global.Telerik.Web.UI.RadDockZone()
         Me.Zone4 = __ctrl
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ID = "Zone4"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Zone4"
         __ctrl.Orientation = Global.System.Web.UI.WebControls.Orientation.Vertical
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("EnableAnimation", "true")
-        DirectCast(__ctrl, Global.Telerik.Web.UI.RadWebControl).BorderStyle = Global.System.Web.UI.WebControls.BorderStyle.None
+        __ctrl.BorderStyle = Global.System.Web.UI.WebControls.BorderStyle.None
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "z-index: 30 !important;")
         Me.__BuildControl__control170(__ctrl.Controls)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51958, 10946, False})
@@ -99,7 +99,7 @@ Partial Public Class hosts_host_aspx
         __ctrl.ID = "RadDockColumn2"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: top;")
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control131()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlZone2())
         __parser.AddParsedSubObject(Me.__BuildControl__control169())
@@ -120,11 +120,11 @@ Partial Public Class hosts_host_aspx
     Private Function __BuildControlRadDockLayout1() As Global.Telerik.Web.UI.RadDockLayout
         Dim __ctrl As Global.Telerik.Web.UI.RadDockLayout = New Global.Telerik.Web.UI.RadDockLayout()
         Me.RadDockLayout1 = __ctrl
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ID = "RadDockLayout1"
+        __ctrl.ID = "RadDockLayout1"
         __ctrl.Skin = "Metro"
         __ctrl.RenderingMode = Global.Telerik.Web.UI.RenderMode.Native
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control39()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlRadDockColumn1())
         __parser.AddParsedSubObject(Me.__BuildControl__control130())
@@ -145,13 +145,13 @@ Partial Public Class hosts_host_aspx
     Private Function __BuildControlMainPanel() As Global.Telerik.Web.UI.RadAjaxPanel
         Dim __ctrl As Global.Telerik.Web.UI.RadAjaxPanel = New Global.Telerik.Web.UI.RadAjaxPanel()
         Me.MainPanel = __ctrl
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ID = "MainPanel"
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).Width = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).Height = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).CssClass = "mainPanel"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "MainPanel"
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
+        __ctrl.Height = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
+        __ctrl.CssClass = "mainPanel"
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control34()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlTitleLabel())
         __parser.AddParsedSubObject(Me.__BuildControl__control35())
@@ -178,7 +178,7 @@ Partial Public Class hosts_host_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "outerPageContainer")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%;")
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control33()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlMainPanel())
         __parser.AddParsedSubObject(Me.__BuildControl__control227())
@@ -252,7 +252,7 @@ Partial Public Class hosts_host_aspx
         Me.form1 = __ctrl
         __ctrl.ID = "form1"
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control10()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlRadScriptManager1())
         __parser.AddParsedSubObject(Me.__BuildControl__control11())
@@ -282,7 +282,7 @@ Partial Public Class hosts_host_aspx
         __ctrl.ViewStateEncryptionMode = Global.System.Web.UI.ViewStateEncryptionMode.Always
         Me.InitializeCulture()
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control2()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __parser.AddParsedSubObject(Me.__BuildControlHead1())
         __parser.AddParsedSubObject(Me.__BuildControl__control9())
