@@ -12,8 +12,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                        <td><div style=""margin-left: 20px; margin-top: 3px;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39977, 148, True})
-        __BuildControl__control144 = ctrl
-        Return __BuildControl__control144
+        Return ctrl
     End Function
 
     '''<summary>
@@ -29,8 +28,7 @@ Partial Public Class hosts_host_aspx
         Me.d_clip_button.ID = "d_clip_button"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40125, 62, False})
-        __BuildControld_clip_button = ctrl
-        Return __BuildControld_clip_button
+        Return ctrl
     End Function
 
     '''<summary>
@@ -49,8 +47,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40187, 653, True})
-        __BuildControl__control145 = ctrl
-        Return __BuildControl__control145
+        Return ctrl
     End Function
 
     '''<summary>
@@ -68,8 +65,7 @@ Partial Public Class hosts_host_aspx
         Me.Label14.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40840, 86, False})
-        __BuildControlLabel14 = ctrl
-        Return __BuildControlLabel14
+        Return ctrl
     End Function
 
     '''<summary>
@@ -85,8 +81,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40926, 374, True})
-        __BuildControl__control146 = ctrl
-        Return __BuildControl__control146
+        Return ctrl
     End Function
 
     '''<summary>
@@ -102,8 +97,7 @@ Partial Public Class hosts_host_aspx
         Me.HostType.ID = "HostType"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41300, 52, False})
-        __BuildControlHostType = ctrl
-        Return __BuildControlHostType
+        Return ctrl
     End Function
 
     '''<summary>
@@ -120,8 +114,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41352, 461, True})
-        __BuildControl__control147 = ctrl
-        Return __BuildControl__control147
+        Return ctrl
     End Function
 
     '''<summary>
@@ -139,8 +132,7 @@ Partial Public Class hosts_host_aspx
         Me.Label5.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41813, 92, False})
-        __BuildControlLabel5 = ctrl
-        Return __BuildControlLabel5
+        Return ctrl
     End Function
 
     '''<summary>
@@ -156,8 +148,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41905, 374, True})
-        __BuildControl__control148 = ctrl
-        Return __BuildControl__control148
+        Return ctrl
     End Function
 
     '''<summary>
@@ -173,8 +164,7 @@ Partial Public Class hosts_host_aspx
         Me.OperatingSystem.ID = "OperatingSystem"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42279, 59, False})
-        __BuildControlOperatingSystem = ctrl
-        Return __BuildControlOperatingSystem
+        Return ctrl
     End Function
 
     '''<summary>
@@ -191,8 +181,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42338, 440, True})
-        __BuildControl__control149 = ctrl
-        Return __BuildControl__control149
+        Return ctrl
     End Function
 
     '''<summary>
@@ -210,8 +199,7 @@ Partial Public Class hosts_host_aspx
         Me.Label16.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42778, 92, False})
-        __BuildControlLabel16 = ctrl
-        Return __BuildControlLabel16
+        Return ctrl
     End Function
 
     '''<summary>
@@ -227,8 +215,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42870, 353, True})
-        __BuildControl__control150 = ctrl
-        Return __BuildControl__control150
+        Return ctrl
     End Function
 
     '''<summary>
@@ -244,8 +231,7 @@ Partial Public Class hosts_host_aspx
         Me.VirtualMachine.ID = "VirtualMachine"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43223, 58, False})
-        __BuildControlVirtualMachine = ctrl
-        Return __BuildControlVirtualMachine
+        Return ctrl
     End Function
 
     '''<summary>
@@ -262,8 +248,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43281, 440, True})
-        __BuildControl__control151 = ctrl
-        Return __BuildControl__control151
+        Return ctrl
     End Function
 
     '''<summary>
@@ -281,8 +266,7 @@ Partial Public Class hosts_host_aspx
         Me.Label19.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43721, 97, False})
-        __BuildControlLabel19 = ctrl
-        Return __BuildControlLabel19
+        Return ctrl
     End Function
 
     '''<summary>
@@ -298,8 +282,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43818, 353, True})
-        __BuildControl__control152 = ctrl
-        Return __BuildControl__control152
+        Return ctrl
     End Function
 
     '''<summary>
@@ -315,8 +298,7 @@ Partial Public Class hosts_host_aspx
         Me.VirtualMachineType.ID = "VirtualMachineType"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 44171, 62, False})
-        __BuildControlVirtualMachineType = ctrl
-        Return __BuildControlVirtualMachineType
+        Return ctrl
     End Function
 
     '''<summary>
@@ -340,8 +322,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 44233, 967, True})
-        __BuildControl__control153 = ctrl
-        Return __BuildControl__control153
+        Return ctrl
     End Function
 
     '''<summary>
@@ -359,8 +340,7 @@ Partial Public Class hosts_host_aspx
         Me.Label20.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45200, 88, False})
-        __BuildControlLabel20 = ctrl
-        Return __BuildControlLabel20
+        Return ctrl
     End Function
 
     '''<summary>
@@ -376,8 +356,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45288, 390, True})
-        __BuildControl__control154 = ctrl
-        Return __BuildControl__control154
+        Return ctrl
     End Function
 
     '''<summary>
@@ -393,8 +372,7 @@ Partial Public Class hosts_host_aspx
         Me.InternalIP.ID = "InternalIP"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45678, 54, False})
-        __BuildControlInternalIP = ctrl
-        Return __BuildControlInternalIP
+        Return ctrl
     End Function
 
     '''<summary>
@@ -411,8 +389,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45732, 481, True})
-        __BuildControl__control155 = ctrl
-        Return __BuildControl__control155
+        Return ctrl
     End Function
 
     '''<summary>
@@ -430,8 +407,7 @@ Partial Public Class hosts_host_aspx
         Me.Label121.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46213, 89, False})
-        __BuildControlLabel121 = ctrl
-        Return __BuildControlLabel121
+        Return ctrl
     End Function
 
     '''<summary>
@@ -447,8 +423,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46302, 390, True})
-        __BuildControl__control156 = ctrl
-        Return __BuildControl__control156
+        Return ctrl
     End Function
 
     '''<summary>
@@ -464,8 +439,7 @@ Partial Public Class hosts_host_aspx
         Me.ExternalIP.ID = "ExternalIP"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46692, 54, False})
-        __BuildControlExternalIP = ctrl
-        Return __BuildControlExternalIP
+        Return ctrl
     End Function
 
     '''<summary>
@@ -482,8 +456,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46746, 481, True})
-        __BuildControl__control157 = ctrl
-        Return __BuildControl__control157
+        Return ctrl
     End Function
 
     '''<summary>
@@ -501,8 +474,7 @@ Partial Public Class hosts_host_aspx
         Me.Label22.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47227, 88, False})
-        __BuildControlLabel22 = ctrl
-        Return __BuildControlLabel22
+        Return ctrl
     End Function
 
     '''<summary>
@@ -518,8 +490,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47315, 390, True})
-        __BuildControl__control158 = ctrl
-        Return __BuildControl__control158
+        Return ctrl
     End Function
 
     '''<summary>
@@ -535,8 +506,7 @@ Partial Public Class hosts_host_aspx
         Me.MACAddress.ID = "MACAddress"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47705, 54, False})
-        __BuildControlMACAddress = ctrl
-        Return __BuildControlMACAddress
+        Return ctrl
     End Function
 
     '''<summary>
@@ -554,8 +524,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47759, 601, True})
-        __BuildControl__control159 = ctrl
-        Return __BuildControl__control159
+        Return ctrl
     End Function
 
     '''<summary>
@@ -573,8 +542,7 @@ Partial Public Class hosts_host_aspx
         Me.Label23.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48360, 92, False})
-        __BuildControlLabel23 = ctrl
-        Return __BuildControlLabel23
+        Return ctrl
     End Function
 
     '''<summary>
@@ -588,8 +556,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                 ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48452, 199, True})
-        __BuildControl__control160 = ctrl
-        Return __BuildControl__control160
+        Return ctrl
     End Function
 
     '''<summary>
@@ -605,8 +572,7 @@ Partial Public Class hosts_host_aspx
         Me.DatabaseServer.ID = "DatabaseServer"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48651, 58, False})
-        __BuildControlDatabaseServer = ctrl
-        Return __BuildControlDatabaseServer
+        Return ctrl
     End Function
 
     '''<summary>
@@ -623,8 +589,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48709, 460, True})
-        __BuildControl__control161 = ctrl
-        Return __BuildControl__control161
+        Return ctrl
     End Function
 
     '''<summary>
@@ -642,8 +607,7 @@ Partial Public Class hosts_host_aspx
         Me.Label24.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49169, 94, False})
-        __BuildControlLabel24 = ctrl
-        Return __BuildControlLabel24
+        Return ctrl
     End Function
 
     '''<summary>
@@ -659,8 +623,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49263, 369, True})
-        __BuildControl__control162 = ctrl
-        Return __BuildControl__control162
+        Return ctrl
     End Function
 
     '''<summary>
@@ -676,8 +639,7 @@ Partial Public Class hosts_host_aspx
         Me.SQLInstanceName.ID = "SQLInstanceName"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49632, 59, False})
-        __BuildControlSQLInstanceName = ctrl
-        Return __BuildControlSQLInstanceName
+        Return ctrl
     End Function
 
     '''<summary>
@@ -694,8 +656,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49691, 460, True})
-        __BuildControl__control163 = ctrl
-        Return __BuildControl__control163
+        Return ctrl
     End Function
 
     '''<summary>
@@ -713,8 +674,7 @@ Partial Public Class hosts_host_aspx
         Me.Label25.ForeColor = System.Drawing.Color.Black
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50151, 90, False})
-        __BuildControlLabel25 = ctrl
-        Return __BuildControlLabel25
+        Return ctrl
     End Function
 
     '''<summary>
@@ -730,8 +690,7 @@ Partial Public Class hosts_host_aspx
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50241, 369, True})
-        __BuildControl__control164 = ctrl
-        Return __BuildControl__control164
+        Return ctrl
     End Function
 
     '''<summary>
@@ -747,8 +706,7 @@ Partial Public Class hosts_host_aspx
         Me.RemoteConnectionPortNumber.ID = "RemoteConnectionPortNumber"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50610, 70, False})
-        __BuildControlRemoteConnectionPortNumber = ctrl
-        Return __BuildControlRemoteConnectionPortNumber
+        Return ctrl
     End Function
 
     '''<summary>
@@ -773,8 +731,7 @@ Partial Public Class hosts_host_aspx
             "                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50680, 799, True})
-        __BuildControl__control165 = ctrl
-        Return __BuildControl__control165
+        Return ctrl
     End Function
 
     '''<summary>
@@ -786,8 +743,7 @@ Partial Public Class hosts_host_aspx
         ctrl = New Global.System.Web.UI.LiteralControl("Edit Host Properties")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51573, 20, True})
-        __BuildControl__control166 = ctrl
-        Return __BuildControl__control166
+        Return ctrl
     End Function
 
 End Class
