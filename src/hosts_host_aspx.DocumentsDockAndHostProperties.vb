@@ -130,7 +130,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34557, 54, True})
         Return __ctrl
@@ -177,7 +177,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                </div>" & vbCrLf & "                                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34617, 102, True})
         Return __ctrl
@@ -249,7 +249,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        ")
 
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34725, 42, True})
@@ -349,7 +349,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34897, 30, True})
         Return __ctrl
@@ -404,7 +404,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34932, 32, True})
         Return __ctrl
@@ -419,7 +419,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35032, 34, True})
         Return __ctrl
@@ -434,7 +434,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            ")
 
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35614, 46, True})
@@ -450,17 +450,17 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                <fieldset style=""width: 100%; min-height: 180px; padding: 0;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                    <legend class=""title"" style=""margin-left: 10px;"">Host Properties</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                    <div style=""padding: 5px 10px 5px 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                        <table style=""border: 0; padding: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                <td style=""vertical-align: top; width: 50%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                    <table style=""border: 0; padding: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; width: 135px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                " & vbCrLf & _
+            "                                                <fieldset style=""width: 100%; min-height: 180px; padding: 0;"">" & vbCrLf & _
+            "                                                    <legend class=""title"" style=""margin-left: 10px;"">Host Properties</legend>" & vbCrLf & vbCrLf & _
+            "                                                    <div style=""padding: 5px 10px 5px 10px;"">" & vbCrLf & vbCrLf & _
+            "                                                        <table style=""border: 0; padding: 0px;"">" & vbCrLf & _
+            "                                                            <tr>" & vbCrLf & _
+            "                                                                <td style=""vertical-align: top; width: 50%;"">" & vbCrLf & _
+            "                                                                    <table style=""border: 0; padding: 0px;"">" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; width: 135px;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35735, 1051, True})
@@ -496,9 +496,9 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                : </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                : </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36876, 275, True})
@@ -535,7 +535,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                                             ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;" & vbCrLf & "                                                                             ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37293, 85, True})
         Return __ctrl
@@ -568,11 +568,11 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; min-width: 135px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; min-width: 135px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37434, 465, True})
@@ -608,10 +608,10 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                : " & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37984, 374, True})
@@ -645,7 +645,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38410, 82, True})
         Return __ctrl
@@ -683,7 +683,7 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38658, 82, True})
         Return __ctrl
@@ -722,10 +722,10 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
             "                                                                            <td style=""height: 20px; min-width: 135px; vertical-align: top;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38940, 383, True})
@@ -761,11 +761,11 @@ Partial Public Class hosts_host_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl(" : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <table cellpadding=""0"" cellspacing=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(" : " & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
+            "                                                                                <table cellpadding=""0"" cellspacing=""0"">" & vbCrLf & _
+            "                                                                                    <tr>" & vbCrLf & _
             "                                                                                        <td>")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39408, 516, True})

@@ -8,7 +8,7 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control144() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & _
             "                                                                                        <td><div style=""margin-left: 20px; margin-top: 3px;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39977, 148, True})
@@ -37,13 +37,13 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control145() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl("</div></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; width: 135px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl("</div></td>" & vbCrLf & _
+            "                                                                                    </tr>" & vbCrLf & _
+            "                                                                                </table>" & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; width: 135px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40187, 653, True})
@@ -74,10 +74,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control146() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                : " & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40926, 374, True})
@@ -106,11 +106,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control147() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; width: 135px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; width: 135px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41352, 461, True})
@@ -141,10 +141,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control148() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                : " & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41905, 374, True})
@@ -173,11 +173,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control149() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; width: 135px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; width: 135px;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42338, 440, True})
@@ -208,10 +208,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control150() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                : " & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42870, 353, True})
@@ -240,11 +240,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control151() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px; width: 135px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                        <tr>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px; width: 135px;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43281, 440, True})
@@ -275,10 +275,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control152() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <td style=""height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                : " & vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                            <td style=""height: 20px;"">" & vbCrLf & _
             "                                                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43818, 353, True})
@@ -307,18 +307,18 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control153() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                <td style=""height: 25px; width: 20px;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                <td style=""vertical-align: top; width: 50%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                    <table style=""border: 0; padding: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; min-width: 135px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                            </td>" & vbCrLf & _
+            "                                                                        </tr>" & vbCrLf & _
+            "                                                                    </table>" & vbCrLf & _
+            "                                                                </td>" & vbCrLf & _
+            vbCrLf & _
+            "                                                                <td style=""height: 25px; width: 20px;"">&nbsp;</td>" & vbCrLf & _
+            vbCrLf & _
+            "                                                                <td style=""vertical-align: top; width: 50%;"">" & vbCrLf & _
+            "                                                                    <table style=""border: 0; padding: 0px;"">" & vbCrLf & _
+            "                                                                            <tr>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; min-width: 135px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 44233, 967, True})
@@ -349,10 +349,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control154() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                    : " & vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45288, 390, True})
@@ -381,11 +381,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control155() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; width: 135px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                            </tr>" & vbCrLf & _
+            "                                                                            <tr>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; width: 135px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45732, 481, True})
@@ -416,10 +416,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control156() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                    : " & vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46302, 390, True})
@@ -448,11 +448,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control157() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; width: 135px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                            </tr>" & vbCrLf & _
+            "                                                                            <tr>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; width: 135px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46746, 481, True})
@@ -483,10 +483,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control158() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                    : " & vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47315, 390, True})
@@ -515,12 +515,12 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control159() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
             "                                                                            </tr>" & _
-            "                                                                                                                                             " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; width: 135px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "                                                                                                                                             " & vbCrLf & _
+            "                                                                            <tr>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; width: 135px;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47759, 601, True})
@@ -551,8 +551,8 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control160() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(" : </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(" : </td>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px;"">" & vbCrLf & _
             "                                                                                 ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48452, 199, True})
@@ -581,11 +581,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control161() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; width: 135px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                            </tr>" & vbCrLf & _
+            "                                                                            <tr>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; width: 135px;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48709, 460, True})
@@ -616,10 +616,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control162() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                    : " & vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49263, 369, True})
@@ -648,11 +648,11 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control163() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px; width: 135px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                            </tr>" & vbCrLf & _
+            "                                                                            <tr>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px; width: 135px;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49691, 460, True})
@@ -683,10 +683,10 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control164() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                    : " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                <td style=""height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                    : " & vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                                <td style=""height: 20px;"">" & vbCrLf & _
             "                                                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50241, 369, True})
@@ -715,19 +715,19 @@ Partial Public Class hosts_host_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control165() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                     </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                <div style=""margin-top: 8px; margin-bottom: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                                                                </td>" & vbCrLf & _
+            "                                                                            </tr>" & vbCrLf & _
+            "                                                                        </table>" & vbCrLf & _
+            "                                                                    </td>" & vbCrLf & _
+            "                                                            </tr>" & vbCrLf & _
+            "                                                        </table>" & vbCrLf & _
+            vbCrLf & _
+            "                                                        " & vbCrLf & _
+            "                                                     </div>" & vbCrLf & _
+            "                                                </fieldset>" & vbCrLf & _
+            vbCrLf & _
+            "                                                <div style=""margin-top: 8px; margin-bottom: 10px;"">" & vbCrLf & _
             "                                                    ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50680, 799, True})
