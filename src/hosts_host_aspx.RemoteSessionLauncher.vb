@@ -11,7 +11,6 @@ Partial Public Class hosts_host_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control36() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(16) & "<br />" & vbCrLf & Space(16))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -20,13 +19,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 42
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlImage5() As Image
-        Dim result As Image
         Dim control As Image = New Image()
         Image5 = control
         control.ApplyStyleSheetSkin(Me)
@@ -40,13 +37,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 99
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control37() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(16) & "&nbsp;Your license subscription for Remote Site Locations has expired prevent access to multiple features on this page." & vbCrLf & Space(12))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -55,13 +50,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 151
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlSubscriptionAlert() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim control As HtmlGenericControl = New HtmlGenericControl("div")
         SubscriptionAlert = control
         control.ID = "SubscriptionAlert"
@@ -83,13 +76,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 398
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control38() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & Space(16))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -98,13 +89,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 20
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control39() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(20) & "<table style=""width: 100%;"">" & vbCrLf & Space(24) & "<tr>" & vbCrLf & Space(28))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -113,13 +102,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 110
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control40() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(32))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -128,13 +115,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 34
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control43() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(44))
         control.TemplateControl = Me
         Dim traceData As Object() = New Object(4) {}
@@ -144,13 +129,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 46
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control44() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(48) & vbCrLf &
             Space(48) & "<fieldset style=""width: 100%; min-height: 220px; padding: 0;"">" & vbCrLf &
             Space(52) & "<legend class=""title"" style=""margin-left: 10px;"">Remote Session Launcher</legend>" & vbCrLf & vbCrLf &
@@ -165,13 +148,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 662
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel2() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         Label2 = control
         control.ApplyStyleSheetSkin(Me)
@@ -185,13 +166,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 89
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control45() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(" : </td>" & vbCrLf &
             Space(60) & "<td style=""height: 20px;"">" & vbCrLf &
             Space(68))
@@ -202,13 +181,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 166
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlImageButton1() As ImageButton
-        Dim result As ImageButton
         Dim control As ImageButton = New ImageButton()
         ImageButton1 = control
         control.ApplyStyleSheetSkin(Me)
@@ -223,13 +200,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 143
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control46() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl("&nbsp;" & vbCrLf & Space(68))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -238,13 +213,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 76
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlSiteLocation2() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         SiteLocation2 = control
         control.ApplyStyleSheetSkin(Me)
@@ -256,13 +229,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 57
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control47() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(60) & "</td>" & vbCrLf &
             Space(56) & "</tr>" & vbCrLf &
@@ -276,13 +247,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 360
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel26() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         Label26 = control
         control.ApplyStyleSheetSkin(Me)
@@ -296,13 +265,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 89
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control48() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(64) & ": </td>" & vbCrLf &
             Space(60) & "<td style=""height: 20px;"">" & vbCrLf &
@@ -314,13 +281,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 227
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRemoteConnectionType() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         RemoteConnectionType = control
         control.ApplyStyleSheetSkin(Me)
@@ -333,13 +298,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 72
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control49() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl("&nbsp;Session&nbsp;" & vbCrLf & Space(64))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -348,13 +311,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 85
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRemoteConnectionPort() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         RemoteConnectionPort = control
         control.ApplyStyleSheetSkin(Me)
@@ -367,13 +328,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 72
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control50() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(60) & "</td>" & Space(56) & vbCrLf &
             Space(56) & "<tr>" & vbCrLf &
@@ -386,13 +345,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 378
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel27() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         Label27 = control
         control.ApplyStyleSheetSkin(Me)
@@ -406,13 +363,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 97
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control51() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(64) & ": " & vbCrLf &
             Space(60) & "</td>" & vbCrLf &
@@ -425,13 +380,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 310
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkedCredImage() As HtmlImage
-        Dim result As HtmlImage
         Dim control As HtmlImage = New HtmlImage()
         LinkedCredImage = control
         control.ID = "LinkedCredImage"
@@ -444,13 +397,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 124
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control52() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(64))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -459,13 +410,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 66
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCredentialsFound() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         CredentialsFound = control
         control.ApplyStyleSheetSkin(Me)
@@ -477,13 +426,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 60
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control53() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(64))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -492,13 +439,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 66
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control54() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl("(Add Credential)")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -507,13 +452,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 16
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlAddCredButton() As LinkButton
-        Dim result As LinkButton
         Dim control As LinkButton = New LinkButton()
         AddCredButton = control
         control.ApplyStyleSheetSkin(Me)
@@ -530,13 +473,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 126
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control55() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(60) & "</td>" & vbCrLf &
             Space(56) & "</tr>   " & vbCrLf &
@@ -551,13 +492,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 455
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel28() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         Label28 = control
         control.ApplyStyleSheetSkin(Me)
@@ -571,13 +510,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 98
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control56() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(64) & ": " & vbCrLf &
             Space(60) & "</td>" & vbCrLf &
@@ -590,13 +527,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 310
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTotalSessions() As Label
-        Dim result As Label
         Dim control As Label = New Label()
         TotalSessions = control
         control.ApplyStyleSheetSkin(Me)
@@ -608,13 +543,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 57
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control57() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(60) & "</td>" & vbCrLf &
             Space(56) & "</tr> " & vbCrLf &
@@ -629,13 +562,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 410
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLaunchImage() As HtmlImage
-        Dim result As HtmlImage
         Dim control As HtmlImage = New HtmlImage()
         LaunchImage = control
         control.ID = "LaunchImage"
@@ -649,13 +580,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 169
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control58() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl("Launch")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -664,25 +593,21 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 6
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRemoteSessionButton() As LinkButton
-        Dim result As LinkButton
         Dim control As LinkButton = New LinkButton()
         RemoteSessionButton = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "RemoteSessionButton"
         control.CssClass = "stLink2"
         control.CausesValidation = False
-        Dim button As LinkButton = control
         Dim launchImg As HtmlImage
         Dim textLiteral As LiteralControl
         Dim parser As IParserAccessor
-        Dim buttonHeight As Unit = New Unit(28.0R, UnitType.Pixel)
-        button.Height = buttonHeight
+        control.Height = New Unit(28.0R, UnitType.Pixel)
         launchImg = __BuildControlLaunchImage()
         parser = control
         parser.AddParsedSubObject(launchImg)
@@ -695,13 +620,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 304
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control59() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf & Space(60))
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -710,13 +633,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 62
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlManualLaunchImage() As HtmlImage
-        Dim result As HtmlImage
         Dim control As HtmlImage = New HtmlImage()
         ManualLaunchImage = control
         control.ID = "ManualLaunchImage"
@@ -730,13 +651,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 172
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control60() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl("Launch (Manual Credentials)")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = control
@@ -745,25 +664,21 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 27
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlManualRemoteSessionButton() As LinkButton
-        Dim result As LinkButton
         Dim control As LinkButton = New LinkButton()
         ManualRemoteSessionButton = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "ManualRemoteSessionButton"
         control.CssClass = "stLink2"
         control.CausesValidation = False
-        Dim button As LinkButton = control
         Dim launchImg As HtmlImage
         Dim textLiteral As LiteralControl
         Dim parser As IParserAccessor
-        Dim buttonHeight As Unit = New Unit(28.0R, UnitType.Pixel)
-        button.Height = buttonHeight
+        control.Height = New Unit(28.0R, UnitType.Pixel)
         launchImg = __BuildControlManualLaunchImage()
         parser = control
         parser.AddParsedSubObject(launchImg)
@@ -776,13 +691,11 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 334
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control61() As LiteralControl
-        Dim result As LiteralControl
         Dim control As LiteralControl = New LiteralControl(vbCrLf &
             Space(56) & "</div>" & vbCrLf &
             Space(52) & "</div>" & vbCrLf &
@@ -795,8 +708,7 @@ Partial Public Class hosts_host_aspx
         traceData(3) = 233
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Return control
     End Function
 End Class
 End Namespace
