@@ -1,4 +1,4 @@
-''' <summary>J4 (open a document), J5 (the documents' row menu) and J6 (the links' row menu).</summary>
+''' <summary>Opening a document, the documents' row menu and the links' row menu.</summary>
 <Collection("Site")>
 Public Class DocumentTests
     Private ReadOnly Site As Site

@@ -1,4 +1,4 @@
-''' <summary>J2 (documents grid), J3 (links grid) and J7 (grid layout actions).</summary>
+''' <summary>The documents grid, the links grid and their grid layout actions.</summary>
 <Collection("Site")>
 Public Class GridTests
     Private ReadOnly Site As Site

@@ -1,4 +1,4 @@
-''' <summary>J1 (show a host) and J10 (the Remote Site Locations licence).</summary>
+''' <summary>Showing a host, and the Remote Site Locations licence.</summary>
 <Collection("Site")>
 Public Class HostPageTests
     Private ReadOnly Site As Site

@@ -1,4 +1,4 @@
-''' <summary>J9 (launch a remote session) and J11 (refresh the grids).</summary>
+''' <summary>Launching a remote session, and refreshing the grids.</summary>
 <Collection("Site")>
 Public Class LaunchTests
     Private ReadOnly Site As Site
